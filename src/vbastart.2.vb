@@ -1,0 +1,271 @@
+Option Strict Off
+Option Explicit On
+Partial Friend Class vbastart
+	Inherits System.Windows.Forms.Form
+	
+	''' <summary>
+	''' Every handler below repeats this create, show, open and quit-on-failure sequence; only the
+	''' file name differs.
+	''' </summary>
+	Private Sub bingo_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles bingo.Click
+		' VB.NET gives all three names the type Object, so calls on Excelもどき are late bound and
+		' resolved at run time, which depends on Option Strict Off.
+		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		' This call is above On Error, so if the spreadsheet application cannot be created, the
+		' exception reaches the click event uncaught and the message below is never shown.
+		Excelもどき = CreateObject("Excel.Application")
+		エラートラップ = True
+		' From here on, any failure jumps to おしまい, including setting Visible as well as Open.
+		On Error GoTo おしまい
+		Dim myPathArray As String
+		myPathArray = My.Application.Info.DirectoryPath & "\bingo.xls"
+		
+		With Excelもどき
+			.Application.Visible = True
+			' On success the instance stays open for the user. The local reference is dropped and
+			' the launcher never quits it.
+			.Application.Workbooks.Open(FileName:=myPathArray)
+		End With
+		' Without this, a successful open falls through into おしまい and quits the application the
+		' workbook just opened in.
+		Exit Sub
+		
+おしまい: 
+		' Visible is set before Open, so a failed open leaves an empty window showing. Quitting
+		' here closes that instance instead of leaving it running.
+		Excelもどき.quit()
+		' The text says the workbook is missing or may have been renamed, but it appears for every
+		' error trapped above, whatever the real cause.
+		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
+	End Sub
+	
+	Private Sub ck_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ck.Click
+		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Excelもどき = CreateObject("Excel.Application")
+		エラートラップ = True
+		On Error GoTo おしまい
+		Dim myPathArray As String
+		myPathArray = My.Application.Info.DirectoryPath & "\サークル計算.xls"
+		
+		With Excelもどき
+			.Application.Visible = True
+			.Application.Workbooks.Open(FileName:=myPathArray)
+		End With
+		Exit Sub
+		
+おしまい: 
+		Excelもどき.quit()
+		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
+	End Sub
+	
+	Private Sub flash_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles flash.Click
+		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Excelもどき = CreateObject("Excel.Application")
+		エラートラップ = True
+		On Error GoTo おしまい
+		Dim myPathArray As String
+		myPathArray = My.Application.Info.DirectoryPath & "\フラッシュカード簡単作成.xls"
+		
+		With Excelもどき
+			.Application.Visible = True
+			.Application.Workbooks.Open(FileName:=myPathArray)
+		End With
+		Exit Sub
+		
+おしまい: 
+		Excelもどき.quit()
+		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
+	End Sub
+	
+	Private Sub hiki10_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles hiki10.Click
+		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Excelもどき = CreateObject("Excel.Application")
+		エラートラップ = True
+		On Error GoTo おしまい
+		Dim myPathArray As String
+		myPathArray = My.Application.Info.DirectoryPath & "\10回ひき算.xls"
+		
+		With Excelもどき
+			.Application.Visible = True
+			.Application.Workbooks.Open(FileName:=myPathArray)
+		End With
+		Exit Sub
+		
+おしまい: 
+		Excelもどき.quit()
+		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
+	End Sub
+	
+	Private Sub hiki100_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles hiki100.Click
+		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Excelもどき = CreateObject("Excel.Application")
+		エラートラップ = True
+		On Error GoTo おしまい
+		Dim myPathArray As String
+		' The name must match the file beside the executable character for character. For example,
+		' 百ます計算（ひき算）.xls uses full-width parentheses, while 時刻の計算(vba).xls uses half-width ones.
+		myPathArray = My.Application.Info.DirectoryPath & "\百ます計算（ひき算）.xls"
+		
+		With Excelもどき
+			.Application.Visible = True
+			.Application.Workbooks.Open(FileName:=myPathArray)
+		End With
+		Exit Sub
+		
+おしまい: 
+		Excelもどき.quit()
+		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
+	End Sub
+	
+	Private Sub hiki40_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles hiki40.Click
+		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Excelもどき = CreateObject("Excel.Application")
+		エラートラップ = True
+		On Error GoTo おしまい
+		Dim myPathArray As String
+		myPathArray = My.Application.Info.DirectoryPath & "\ひき算40.xls"
+		
+		With Excelもどき
+			.Application.Visible = True
+			.Application.Workbooks.Open(FileName:=myPathArray)
+		End With
+		Exit Sub
+		
+おしまい: 
+		Excelもどき.quit()
+		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
+	End Sub
+	
+	Private Sub hiki80_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles hiki80.Click
+		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Excelもどき = CreateObject("Excel.Application")
+		エラートラップ = True
+		On Error GoTo おしまい
+		Dim myPathArray As String
+		myPathArray = My.Application.Info.DirectoryPath & "\ひき算80.xls"
+		
+		With Excelもどき
+			.Application.Visible = True
+			.Application.Workbooks.Open(FileName:=myPathArray)
+		End With
+		Exit Sub
+		
+おしまい: 
+		Excelもどき.quit()
+		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
+	End Sub
+	
+	Private Sub ikutsuzu1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ikutsuzu1.Click
+		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Excelもどき = CreateObject("Excel.Application")
+		エラートラップ = True
+		On Error GoTo おしまい
+		Dim myPathArray As String
+		myPathArray = My.Application.Info.DirectoryPath & "\いくつずつふえる.xls"
+		
+		With Excelもどき
+			.Application.Visible = True
+			.Application.Workbooks.Open(FileName:=myPathArray)
+		End With
+		Exit Sub
+		
+おしまい: 
+		Excelもどき.quit()
+		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
+	End Sub
+	
+	Private Sub jigu1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles jigu1.Click
+		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Excelもどき = CreateObject("Excel.Application")
+		エラートラップ = True
+		On Error GoTo おしまい
+		Dim myPathArray As String
+		myPathArray = My.Application.Info.DirectoryPath & "\ジグザグ計算.xls"
+		
+		With Excelもどき
+			.Application.Visible = True
+			.Application.Workbooks.Open(FileName:=myPathArray)
+		End With
+		Exit Sub
+		
+おしまい: 
+		Excelもどき.quit()
+		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
+	End Sub
+	
+	Private Sub jikoku1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles jikoku1.Click
+		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Excelもどき = CreateObject("Excel.Application")
+		エラートラップ = True
+		On Error GoTo おしまい
+		Dim myPathArray As String
+		myPathArray = My.Application.Info.DirectoryPath & "\時刻の計算(vba).xls"
+		
+		With Excelもどき
+			.Application.Visible = True
+			.Application.Workbooks.Open(FileName:=myPathArray)
+		End With
+		Exit Sub
+		
+おしまい: 
+		Excelもどき.quit()
+		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
+	End Sub
+	
+	Private Sub kake100_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kake100.Click
+		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Excelもどき = CreateObject("Excel.Application")
+		エラートラップ = True
+		On Error GoTo おしまい
+		Dim myPathArray As String
+		myPathArray = My.Application.Info.DirectoryPath & "\百ます計算（かけ算）.xls"
+		
+		With Excelもどき
+			.Application.Visible = True
+			.Application.Workbooks.Open(FileName:=myPathArray)
+		End With
+		Exit Sub
+		
+おしまい: 
+		Excelもどき.quit()
+		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
+	End Sub
+	
+	Private Sub kakudo1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kakudo1.Click
+		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Excelもどき = CreateObject("Excel.Application")
+		エラートラップ = True
+		On Error GoTo おしまい
+		Dim myPathArray As String
+		myPathArray = My.Application.Info.DirectoryPath & "\角度の学習１(vba).xls"
+		
+		With Excelもどき
+			.Application.Visible = True
+			.Application.Workbooks.Open(FileName:=myPathArray)
+		End With
+		Exit Sub
+		
+おしまい: 
+		Excelもどき.quit()
+		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
+	End Sub
+	
+	Private Sub kakudo2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kakudo2.Click
+		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Excelもどき = CreateObject("Excel.Application")
+		エラートラップ = True
+		On Error GoTo おしまい
+		Dim myPathArray As String
+		myPathArray = My.Application.Info.DirectoryPath & "\角度の学習２(vba).xls"
+		
+		With Excelもどき
+			.Application.Visible = True
+			.Application.Workbooks.Open(FileName:=myPathArray)
+		End With
+		Exit Sub
+		
+おしまい: 
+		Excelもどき.quit()
+		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
+	End Sub
+End Class
