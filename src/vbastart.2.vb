@@ -268,4 +268,251 @@ Partial Friend Class vbastart
 		Excelもどき.quit()
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
+	
+	Private Sub kakudo3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kakudo3.Click
+		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Excelもどき = CreateObject("Excel.Application")
+		エラートラップ = True
+		On Error GoTo おしまい
+		Dim myPathArray As String
+		myPathArray = My.Application.Info.DirectoryPath & "\角度の学習３(vba).xls"
+		
+		With Excelもどき
+			.Application.Visible = True
+			.Application.Workbooks.Open(FileName:=myPathArray)
+		End With
+		Exit Sub
+		
+おしまい: 
+		Excelもどき.quit()
+		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
+	End Sub
+	
+	Private Sub kanji_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kanji.Click
+		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Excelもどき = CreateObject("Excel.Application")
+		エラートラップ = True
+		On Error GoTo おしまい
+		Dim myPathArray As String
+		myPathArray = My.Application.Info.DirectoryPath & "\漢字プリント1006.xls"
+		
+		With Excelもどき
+			.Application.Visible = True
+			.Application.Workbooks.Open(FileName:=myPathArray)
+		End With
+		Exit Sub
+		
+おしまい: 
+		Excelもどき.quit()
+		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
+	End Sub
+	
+	Private Sub kuku40_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kuku40.Click
+		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Excelもどき = CreateObject("Excel.Application")
+		エラートラップ = True
+		On Error GoTo おしまい
+		Dim myPathArray As String
+		myPathArray = My.Application.Info.DirectoryPath & "\かけ算九九40.xls"
+		
+		With Excelもどき
+			.Application.Visible = True
+			.Application.Workbooks.Open(FileName:=myPathArray)
+		End With
+		Exit Sub
+		
+おしまい: 
+		Excelもどき.quit()
+		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
+	End Sub
+	
+	Private Sub kuku80_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kuku80.Click
+		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Excelもどき = CreateObject("Excel.Application")
+		エラートラップ = True
+		On Error GoTo おしまい
+		Dim myPathArray As String
+		myPathArray = My.Application.Info.DirectoryPath & "\かけ算九九80.xls"
+		
+		With Excelもどき
+			.Application.Visible = True
+			.Application.Workbooks.Open(FileName:=myPathArray)
+		End With
+		Exit Sub
+		
+おしまい: 
+		Excelもどき.quit()
+		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
+	End Sub
+	
+	Private Sub mitsumori1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mitsumori1.Click
+		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Excelもどき = CreateObject("Excel.Application")
+		エラートラップ = True
+		On Error GoTo おしまい
+		Dim myPathArray As String
+		myPathArray = My.Application.Info.DirectoryPath & "\見積もり小数たし算.xls"
+		
+		With Excelもどき
+			.Application.Visible = True
+			.Application.Workbooks.Open(FileName:=myPathArray)
+		End With
+		Exit Sub
+		
+おしまい: 
+		Excelもどき.quit()
+		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
+	End Sub
+	
+	Private Sub mitsumori2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mitsumori2.Click
+		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Excelもどき = CreateObject("Excel.Application")
+		エラートラップ = True
+		On Error GoTo おしまい
+		Dim myPathArray As String
+		myPathArray = My.Application.Info.DirectoryPath & "\見積もり小数ひき算.xls"
+		
+		With Excelもどき
+			.Application.Visible = True
+			.Application.Workbooks.Open(FileName:=myPathArray)
+		End With
+		Exit Sub
+		
+おしまい: 
+		Excelもどき.quit()
+		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
+	End Sub
+	
+	Private Sub nidantashi_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles nidantashi.Click
+		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Excelもどき = CreateObject("Excel.Application")
+		エラートラップ = True
+		On Error GoTo おしまい
+		Dim myPathArray As String
+		myPathArray = My.Application.Info.DirectoryPath & "\2段たし算.xls"
+		
+		With Excelもどき
+			.Application.Visible = True
+			.Application.Workbooks.Open(FileName:=myPathArray)
+		End With
+		Exit Sub
+		
+おしまい: 
+		Excelもどき.quit()
+		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
+	End Sub
+	
+	Private Sub okane1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles okane1.Click
+		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Excelもどき = CreateObject("Excel.Application")
+		エラートラップ = True
+		On Error GoTo おしまい
+		Dim myPathArray As String
+		myPathArray = My.Application.Info.DirectoryPath & "\お金の計算１(vba).xls"
+		
+		With Excelもどき
+			.Application.Visible = True
+			.Application.Workbooks.Open(FileName:=myPathArray)
+		End With
+		Exit Sub
+		
+おしまい: 
+		Excelもどき.quit()
+		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
+	End Sub
+	
+	Private Sub okane2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles okane2.Click
+		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Excelもどき = CreateObject("Excel.Application")
+		エラートラップ = True
+		On Error GoTo おしまい
+		Dim myPathArray As String
+		myPathArray = My.Application.Info.DirectoryPath & "\お金の計算２(vba).xls"
+		
+		With Excelもどき
+			.Application.Visible = True
+			.Application.Workbooks.Open(FileName:=myPathArray)
+		End With
+		Exit Sub
+		
+おしまい: 
+		Excelもどき.quit()
+		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
+	End Sub
+	
+	Private Sub okane3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles okane3.Click
+		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Excelもどき = CreateObject("Excel.Application")
+		エラートラップ = True
+		On Error GoTo おしまい
+		Dim myPathArray As String
+		myPathArray = My.Application.Info.DirectoryPath & "\お金の計算３(vba).xls"
+		
+		With Excelもどき
+			.Application.Visible = True
+			.Application.Workbooks.Open(FileName:=myPathArray)
+		End With
+		Exit Sub
+		
+おしまい: 
+		Excelもどき.quit()
+		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
+	End Sub
+	
+	Private Sub sankaku_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles sankaku.Click
+		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Excelもどき = CreateObject("Excel.Application")
+		エラートラップ = True
+		On Error GoTo おしまい
+		Dim myPathArray As String
+		myPathArray = My.Application.Info.DirectoryPath & "\三角計算.xls"
+		
+		With Excelもどき
+			.Application.Visible = True
+			.Application.Workbooks.Open(FileName:=myPathArray)
+		End With
+		Exit Sub
+		
+おしまい: 
+		Excelもどき.quit()
+		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
+	End Sub
+	
+	Private Sub seitashihi_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles seitashihi.Click
+		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Excelもどき = CreateObject("Excel.Application")
+		エラートラップ = True
+		On Error GoTo おしまい
+		Dim myPathArray As String
+		myPathArray = My.Application.Info.DirectoryPath & "\整数たし算筆算.xls"
+		
+		With Excelもどき
+			.Application.Visible = True
+			.Application.Workbooks.Open(FileName:=myPathArray)
+		End With
+		Exit Sub
+		
+おしまい: 
+		Excelもどき.quit()
+		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
+	End Sub
+	
+	Private Sub tashi10_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tashi10.Click
+		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Excelもどき = CreateObject("Excel.Application")
+		エラートラップ = True
+		On Error GoTo おしまい
+		Dim myPathArray As String
+		myPathArray = My.Application.Info.DirectoryPath & "\10回たし算.xls"
+		
+		With Excelもどき
+			.Application.Visible = True
+			.Application.Workbooks.Open(FileName:=myPathArray)
+		End With
+		Exit Sub
+		
+おしまい: 
+		Excelもどき.quit()
+		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
+	End Sub
 End Class

@@ -27,6 +27,19 @@ Public Class MenuTests
 	<InlineData("kake100", "百ます計算（かけ算）.xls")>
 	<InlineData("kakudo1", "角度の学習１(vba).xls")>
 	<InlineData("kakudo2", "角度の学習２(vba).xls")>
+	<InlineData("kakudo3", "角度の学習３(vba).xls")>
+	<InlineData("kanji", "漢字プリント1006.xls")>
+	<InlineData("kuku40", "かけ算九九40.xls")>
+	<InlineData("kuku80", "かけ算九九80.xls")>
+	<InlineData("mitsumori1", "見積もり小数たし算.xls")>
+	<InlineData("mitsumori2", "見積もり小数ひき算.xls")>
+	<InlineData("nidantashi", "2段たし算.xls")>
+	<InlineData("okane1", "お金の計算１(vba).xls")>
+	<InlineData("okane2", "お金の計算２(vba).xls")>
+	<InlineData("okane3", "お金の計算３(vba).xls")>
+	<InlineData("sankaku", "三角計算.xls")>
+	<InlineData("seitashihi", "整数たし算筆算.xls")>
+	<InlineData("tashi10", "10回たし算.xls")>
 	<InlineData("tashi100", "百ます計算（たし算）.xls")>
 	<InlineData("tashi40", "たし算40.xls")>
 	<InlineData("tashi80", "たし算80.xls")>
