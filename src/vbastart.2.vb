@@ -11,12 +11,11 @@ Partial Friend Class vbastart
 		' VB.NET gives all three names the type Object, so calls on Excelもどき are late bound and
 		' resolved at run time, which depends on Option Strict Off.
 		Dim Excelもどき, エクセルスター, エラートラップ As Object
-		' This call is above On Error, so if the spreadsheet application cannot be created, the
-		' exception reaches the click event uncaught and the message below is never shown.
+		' From here on, any failure jumps to おしまい: creating the spreadsheet application, setting
+		' Visible and Open.
+		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		' From here on, any failure jumps to おしまい, including setting Visible as well as Open.
-		On Error GoTo おしまい
 		Dim myPathArray As String
 		myPathArray = My.Application.Info.DirectoryPath & "\bingo.xls"
 		
@@ -32,8 +31,9 @@ Partial Friend Class vbastart
 		
 おしまい: 
 		' Visible is set before Open, so a failed open leaves an empty window showing. Quitting
-		' here closes that instance instead of leaving it running.
-		Excelもどき.quit()
+		' here closes that instance instead of leaving it running; when the application could not
+		' be created, there is none to quit.
+		If Not Excelもどき Is Nothing Then Excelもどき.quit()
 		' The text says the workbook is missing or may have been renamed, but it appears for every
 		' error trapped above, whatever the real cause.
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
@@ -41,9 +41,9 @@ Partial Friend Class vbastart
 	
 	Private Sub ck_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ck.Click
 		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		On Error GoTo おしまい
 		Dim myPathArray As String
 		myPathArray = My.Application.Info.DirectoryPath & "\サークル計算.xls"
 		
@@ -54,15 +54,15 @@ Partial Friend Class vbastart
 		Exit Sub
 		
 おしまい: 
-		Excelもどき.quit()
+		If Not Excelもどき Is Nothing Then Excelもどき.quit()
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 	
 	Private Sub flash_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles flash.Click
 		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		On Error GoTo おしまい
 		Dim myPathArray As String
 		myPathArray = My.Application.Info.DirectoryPath & "\フラッシュカード簡単作成.xls"
 		
@@ -73,15 +73,15 @@ Partial Friend Class vbastart
 		Exit Sub
 		
 おしまい: 
-		Excelもどき.quit()
+		If Not Excelもどき Is Nothing Then Excelもどき.quit()
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 	
 	Private Sub hiki10_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles hiki10.Click
 		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		On Error GoTo おしまい
 		Dim myPathArray As String
 		myPathArray = My.Application.Info.DirectoryPath & "\10回ひき算.xls"
 		
@@ -92,15 +92,15 @@ Partial Friend Class vbastart
 		Exit Sub
 		
 おしまい: 
-		Excelもどき.quit()
+		If Not Excelもどき Is Nothing Then Excelもどき.quit()
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 	
 	Private Sub hiki100_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles hiki100.Click
 		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		On Error GoTo おしまい
 		Dim myPathArray As String
 		' The name must match the file beside the executable character for character. For example,
 		' 百ます計算（ひき算）.xls uses full-width parentheses, while 時刻の計算(vba).xls uses half-width ones.
@@ -113,15 +113,15 @@ Partial Friend Class vbastart
 		Exit Sub
 		
 おしまい: 
-		Excelもどき.quit()
+		If Not Excelもどき Is Nothing Then Excelもどき.quit()
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 	
 	Private Sub hiki40_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles hiki40.Click
 		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		On Error GoTo おしまい
 		Dim myPathArray As String
 		myPathArray = My.Application.Info.DirectoryPath & "\ひき算40.xls"
 		
@@ -132,15 +132,15 @@ Partial Friend Class vbastart
 		Exit Sub
 		
 おしまい: 
-		Excelもどき.quit()
+		If Not Excelもどき Is Nothing Then Excelもどき.quit()
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 	
 	Private Sub hiki80_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles hiki80.Click
 		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		On Error GoTo おしまい
 		Dim myPathArray As String
 		myPathArray = My.Application.Info.DirectoryPath & "\ひき算80.xls"
 		
@@ -151,15 +151,15 @@ Partial Friend Class vbastart
 		Exit Sub
 		
 おしまい: 
-		Excelもどき.quit()
+		If Not Excelもどき Is Nothing Then Excelもどき.quit()
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 	
 	Private Sub ikutsuzu1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ikutsuzu1.Click
 		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		On Error GoTo おしまい
 		Dim myPathArray As String
 		myPathArray = My.Application.Info.DirectoryPath & "\いくつずつふえる.xls"
 		
@@ -170,15 +170,15 @@ Partial Friend Class vbastart
 		Exit Sub
 		
 おしまい: 
-		Excelもどき.quit()
+		If Not Excelもどき Is Nothing Then Excelもどき.quit()
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 	
 	Private Sub jigu1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles jigu1.Click
 		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		On Error GoTo おしまい
 		Dim myPathArray As String
 		myPathArray = My.Application.Info.DirectoryPath & "\ジグザグ計算.xls"
 		
@@ -189,15 +189,15 @@ Partial Friend Class vbastart
 		Exit Sub
 		
 おしまい: 
-		Excelもどき.quit()
+		If Not Excelもどき Is Nothing Then Excelもどき.quit()
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 	
 	Private Sub jikoku1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles jikoku1.Click
 		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		On Error GoTo おしまい
 		Dim myPathArray As String
 		myPathArray = My.Application.Info.DirectoryPath & "\時刻の計算(vba).xls"
 		
@@ -208,15 +208,15 @@ Partial Friend Class vbastart
 		Exit Sub
 		
 おしまい: 
-		Excelもどき.quit()
+		If Not Excelもどき Is Nothing Then Excelもどき.quit()
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 	
 	Private Sub kake100_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kake100.Click
 		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		On Error GoTo おしまい
 		Dim myPathArray As String
 		myPathArray = My.Application.Info.DirectoryPath & "\百ます計算（かけ算）.xls"
 		
@@ -227,15 +227,15 @@ Partial Friend Class vbastart
 		Exit Sub
 		
 おしまい: 
-		Excelもどき.quit()
+		If Not Excelもどき Is Nothing Then Excelもどき.quit()
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 	
 	Private Sub kakudo1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kakudo1.Click
 		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		On Error GoTo おしまい
 		Dim myPathArray As String
 		myPathArray = My.Application.Info.DirectoryPath & "\角度の学習１(vba).xls"
 		
@@ -246,15 +246,15 @@ Partial Friend Class vbastart
 		Exit Sub
 		
 おしまい: 
-		Excelもどき.quit()
+		If Not Excelもどき Is Nothing Then Excelもどき.quit()
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 	
 	Private Sub kakudo2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kakudo2.Click
 		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		On Error GoTo おしまい
 		Dim myPathArray As String
 		myPathArray = My.Application.Info.DirectoryPath & "\角度の学習２(vba).xls"
 		
@@ -265,15 +265,15 @@ Partial Friend Class vbastart
 		Exit Sub
 		
 おしまい: 
-		Excelもどき.quit()
+		If Not Excelもどき Is Nothing Then Excelもどき.quit()
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 	
 	Private Sub kakudo3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kakudo3.Click
 		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		On Error GoTo おしまい
 		Dim myPathArray As String
 		myPathArray = My.Application.Info.DirectoryPath & "\角度の学習３(vba).xls"
 		
@@ -284,15 +284,15 @@ Partial Friend Class vbastart
 		Exit Sub
 		
 おしまい: 
-		Excelもどき.quit()
+		If Not Excelもどき Is Nothing Then Excelもどき.quit()
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 	
 	Private Sub kanji_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kanji.Click
 		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		On Error GoTo おしまい
 		Dim myPathArray As String
 		myPathArray = My.Application.Info.DirectoryPath & "\漢字プリント1006.xls"
 		
@@ -303,15 +303,15 @@ Partial Friend Class vbastart
 		Exit Sub
 		
 おしまい: 
-		Excelもどき.quit()
+		If Not Excelもどき Is Nothing Then Excelもどき.quit()
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 	
 	Private Sub kuku40_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kuku40.Click
 		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		On Error GoTo おしまい
 		Dim myPathArray As String
 		myPathArray = My.Application.Info.DirectoryPath & "\かけ算九九40.xls"
 		
@@ -322,15 +322,15 @@ Partial Friend Class vbastart
 		Exit Sub
 		
 おしまい: 
-		Excelもどき.quit()
+		If Not Excelもどき Is Nothing Then Excelもどき.quit()
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 	
 	Private Sub kuku80_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kuku80.Click
 		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		On Error GoTo おしまい
 		Dim myPathArray As String
 		myPathArray = My.Application.Info.DirectoryPath & "\かけ算九九80.xls"
 		
@@ -341,15 +341,15 @@ Partial Friend Class vbastart
 		Exit Sub
 		
 おしまい: 
-		Excelもどき.quit()
+		If Not Excelもどき Is Nothing Then Excelもどき.quit()
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 	
 	Private Sub mitsumori1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mitsumori1.Click
 		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		On Error GoTo おしまい
 		Dim myPathArray As String
 		myPathArray = My.Application.Info.DirectoryPath & "\見積もり小数たし算.xls"
 		
@@ -360,15 +360,15 @@ Partial Friend Class vbastart
 		Exit Sub
 		
 おしまい: 
-		Excelもどき.quit()
+		If Not Excelもどき Is Nothing Then Excelもどき.quit()
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 	
 	Private Sub mitsumori2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mitsumori2.Click
 		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		On Error GoTo おしまい
 		Dim myPathArray As String
 		myPathArray = My.Application.Info.DirectoryPath & "\見積もり小数ひき算.xls"
 		
@@ -379,15 +379,15 @@ Partial Friend Class vbastart
 		Exit Sub
 		
 おしまい: 
-		Excelもどき.quit()
+		If Not Excelもどき Is Nothing Then Excelもどき.quit()
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 	
 	Private Sub nidantashi_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles nidantashi.Click
 		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		On Error GoTo おしまい
 		Dim myPathArray As String
 		myPathArray = My.Application.Info.DirectoryPath & "\2段たし算.xls"
 		
@@ -398,15 +398,15 @@ Partial Friend Class vbastart
 		Exit Sub
 		
 おしまい: 
-		Excelもどき.quit()
+		If Not Excelもどき Is Nothing Then Excelもどき.quit()
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 	
 	Private Sub okane1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles okane1.Click
 		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		On Error GoTo おしまい
 		Dim myPathArray As String
 		myPathArray = My.Application.Info.DirectoryPath & "\お金の計算１(vba).xls"
 		
@@ -417,15 +417,15 @@ Partial Friend Class vbastart
 		Exit Sub
 		
 おしまい: 
-		Excelもどき.quit()
+		If Not Excelもどき Is Nothing Then Excelもどき.quit()
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 	
 	Private Sub okane2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles okane2.Click
 		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		On Error GoTo おしまい
 		Dim myPathArray As String
 		myPathArray = My.Application.Info.DirectoryPath & "\お金の計算２(vba).xls"
 		
@@ -436,15 +436,15 @@ Partial Friend Class vbastart
 		Exit Sub
 		
 おしまい: 
-		Excelもどき.quit()
+		If Not Excelもどき Is Nothing Then Excelもどき.quit()
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 	
 	Private Sub okane3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles okane3.Click
 		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		On Error GoTo おしまい
 		Dim myPathArray As String
 		myPathArray = My.Application.Info.DirectoryPath & "\お金の計算３(vba).xls"
 		
@@ -455,15 +455,15 @@ Partial Friend Class vbastart
 		Exit Sub
 		
 おしまい: 
-		Excelもどき.quit()
+		If Not Excelもどき Is Nothing Then Excelもどき.quit()
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 	
 	Private Sub sankaku_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles sankaku.Click
 		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		On Error GoTo おしまい
 		Dim myPathArray As String
 		myPathArray = My.Application.Info.DirectoryPath & "\三角計算.xls"
 		
@@ -474,15 +474,15 @@ Partial Friend Class vbastart
 		Exit Sub
 		
 おしまい: 
-		Excelもどき.quit()
+		If Not Excelもどき Is Nothing Then Excelもどき.quit()
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 	
 	Private Sub seitashihi_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles seitashihi.Click
 		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		On Error GoTo おしまい
 		Dim myPathArray As String
 		myPathArray = My.Application.Info.DirectoryPath & "\整数たし算筆算.xls"
 		
@@ -493,15 +493,15 @@ Partial Friend Class vbastart
 		Exit Sub
 		
 おしまい: 
-		Excelもどき.quit()
+		If Not Excelもどき Is Nothing Then Excelもどき.quit()
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 	
 	Private Sub tashi10_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tashi10.Click
 		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		On Error GoTo おしまい
 		Dim myPathArray As String
 		myPathArray = My.Application.Info.DirectoryPath & "\10回たし算.xls"
 		
@@ -512,7 +512,7 @@ Partial Friend Class vbastart
 		Exit Sub
 		
 おしまい: 
-		Excelもどき.quit()
+		If Not Excelもどき Is Nothing Then Excelもどき.quit()
 		Call MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 End Class

@@ -11,6 +11,7 @@ Partial Friend Class vbastart
 		Dim わーくぶく As Object
 		Dim えくせるあぷり As Object
 
+		On Error GoTo 失敗
 		'Excelのアプリケーションオブジェクトを生成
 		えくせるあぷり = CreateObject("Excel.Application")
 		わーくぶく = True
@@ -19,13 +20,11 @@ Partial Friend Class vbastart
 
 		'ブックを開く場合はここのファイル名を修正してください
 		Dim ファイル As String
-		' The handler is set only after CreateObject, so a failure to start the spreadsheet
-		' application never reaches 失敗 and never shows the message below.
-		On Error GoTo 失敗
 		ファイル = My.Application.Info.DirectoryPath & "\百ます計算（たし算）.xls"
 
 		' Visible is set before Open, so the window shows even when Open fails; the Quit under 失敗
-		' then closes that instance rather than leaving it running.
+		' then closes that instance rather than leaving it running. A failure to create the
+		' application also jumps to 失敗, with no instance to quit.
 		With えくせるあぷり
 			'エクセルのウィンドウを可視状態
 			.Application.Visible = True
@@ -37,7 +36,7 @@ Partial Friend Class vbastart
 		' opened the workbook.
 		Exit Sub
 失敗:
-		えくせるあぷり.quit()
+		If Not えくせるあぷり Is Nothing Then えくせるあぷり.quit()
 		MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 
@@ -48,6 +47,7 @@ Partial Friend Class vbastart
 		Dim わーくぶく As Object
 		Dim えくせるあぷり As Object
 
+		On Error GoTo 失敗
 		'Excelのアプリケーションオブジェクトを生成
 		えくせるあぷり = CreateObject("Excel.Application")
 		わーくぶく = True
@@ -56,7 +56,6 @@ Partial Friend Class vbastart
 
 		'ブックを開く場合はここのファイル名を修正してください
 		Dim ファイル As String
-		On Error GoTo 失敗
 		ファイル = My.Application.Info.DirectoryPath & "\たし算40.xls"
 
 		With えくせるあぷり
@@ -68,7 +67,7 @@ Partial Friend Class vbastart
 		End With
 		Exit Sub
 失敗:
-		えくせるあぷり.quit()
+		If Not えくせるあぷり Is Nothing Then えくせるあぷり.quit()
 		MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 
@@ -79,6 +78,7 @@ Partial Friend Class vbastart
 		Dim わーくぶく As Object
 		Dim えくせるあぷり As Object
 
+		On Error GoTo 失敗
 		'Excelのアプリケーションオブジェクトを生成
 		えくせるあぷり = CreateObject("Excel.Application")
 		わーくぶく = True
@@ -87,7 +87,6 @@ Partial Friend Class vbastart
 
 		'ブックを開く場合はここのファイル名を修正してください
 		Dim ファイル As String
-		On Error GoTo 失敗
 		ファイル = My.Application.Info.DirectoryPath & "\たし算80.xls"
 
 		With えくせるあぷり
@@ -99,7 +98,7 @@ Partial Friend Class vbastart
 		End With
 		Exit Sub
 失敗:
-		えくせるあぷり.quit()
+		If Not えくせるあぷり Is Nothing Then えくせるあぷり.quit()
 		MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 
@@ -110,6 +109,7 @@ Partial Friend Class vbastart
 		Dim わーくぶく As Object
 		Dim えくせるあぷり As Object
 
+		On Error GoTo 失敗
 		'Excelのアプリケーションオブジェクトを生成
 		えくせるあぷり = CreateObject("Excel.Application")
 		わーくぶく = True
@@ -118,7 +118,6 @@ Partial Friend Class vbastart
 
 		'ブックを開く場合はここのファイル名を修正してください
 		Dim ファイル As String
-		On Error GoTo 失敗
 		ファイル = My.Application.Info.DirectoryPath & "\時計の学習１(vba).xls"
 
 		With えくせるあぷり
@@ -130,7 +129,7 @@ Partial Friend Class vbastart
 		End With
 		Exit Sub
 失敗:
-		えくせるあぷり.quit()
+		If Not えくせるあぷり Is Nothing Then えくせるあぷり.quit()
 		MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 
@@ -141,6 +140,7 @@ Partial Friend Class vbastart
 		Dim わーくぶく As Object
 		Dim えくせるあぷり As Object
 
+		On Error GoTo 失敗
 		'Excelのアプリケーションオブジェクトを生成
 		えくせるあぷり = CreateObject("Excel.Application")
 		わーくぶく = True
@@ -149,7 +149,6 @@ Partial Friend Class vbastart
 
 		'ブックを開く場合はここのファイル名を修正してください
 		Dim ファイル As String
-		On Error GoTo 失敗
 		ファイル = My.Application.Info.DirectoryPath & "\時計の学習２(vba).xls"
 
 		With えくせるあぷり
@@ -161,7 +160,7 @@ Partial Friend Class vbastart
 		End With
 		Exit Sub
 失敗:
-		えくせるあぷり.quit()
+		If Not えくせるあぷり Is Nothing Then えくせるあぷり.quit()
 		MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 
@@ -172,6 +171,7 @@ Partial Friend Class vbastart
 		Dim わーくぶく As Object
 		Dim えくせるあぷり As Object
 
+		On Error GoTo 失敗
 		'Excelのアプリケーションオブジェクトを生成
 		えくせるあぷり = CreateObject("Excel.Application")
 		わーくぶく = True
@@ -180,7 +180,6 @@ Partial Friend Class vbastart
 
 		'ブックを開く場合はここのファイル名を修正してください
 		Dim ファイル As String
-		On Error GoTo 失敗
 		ファイル = My.Application.Info.DirectoryPath & "\時計の学習３(vba).xls"
 
 		With えくせるあぷり
@@ -192,7 +191,7 @@ Partial Friend Class vbastart
 		End With
 		Exit Sub
 失敗:
-		えくせるあぷり.quit()
+		If Not えくせるあぷり Is Nothing Then えくせるあぷり.quit()
 		MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 
@@ -203,6 +202,7 @@ Partial Friend Class vbastart
 		Dim わーくぶく As Object
 		Dim えくせるあぷり As Object
 
+		On Error GoTo 失敗
 		'Excelのアプリケーションオブジェクトを生成
 		えくせるあぷり = CreateObject("Excel.Application")
 		わーくぶく = True
@@ -211,7 +211,6 @@ Partial Friend Class vbastart
 
 		'ブックを開く場合はここのファイル名を修正してください
 		Dim ファイル As String
-		On Error GoTo 失敗
 		ファイル = My.Application.Info.DirectoryPath & "\時計の学習４(vba).xls"
 
 		With えくせるあぷり
@@ -223,7 +222,7 @@ Partial Friend Class vbastart
 		End With
 		Exit Sub
 失敗:
-		えくせるあぷり.quit()
+		If Not えくせるあぷり Is Nothing Then えくせるあぷり.quit()
 		MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 
@@ -234,6 +233,7 @@ Partial Friend Class vbastart
 		Dim わーくぶく As Object
 		Dim えくせるあぷり As Object
 
+		On Error GoTo 失敗
 		'Excelのアプリケーションオブジェクトを生成
 		えくせるあぷり = CreateObject("Excel.Application")
 		わーくぶく = True
@@ -242,7 +242,6 @@ Partial Friend Class vbastart
 
 		'ブックを開く場合はここのファイル名を修正してください
 		Dim ファイル As String
-		On Error GoTo 失敗
 		ファイル = My.Application.Info.DirectoryPath & "\あまりのあるわり算100（あまりを出すとき繰り下がり）.xls"
 
 		With えくせるあぷり
@@ -254,7 +253,7 @@ Partial Friend Class vbastart
 		End With
 		Exit Sub
 失敗:
-		えくせるあぷり.quit()
+		If Not えくせるあぷり Is Nothing Then えくせるあぷり.quit()
 		MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 
@@ -265,6 +264,7 @@ Partial Friend Class vbastart
 		Dim わーくぶく As Object
 		Dim えくせるあぷり As Object
 
+		On Error GoTo 失敗
 		'Excelのアプリケーションオブジェクトを生成
 		えくせるあぷり = CreateObject("Excel.Application")
 		わーくぶく = True
@@ -273,7 +273,6 @@ Partial Friend Class vbastart
 
 		'ブックを開く場合はここのファイル名を修正してください
 		Dim ファイル As String
-		On Error GoTo 失敗
 		ファイル = My.Application.Info.DirectoryPath & "\あまりのあるわり算30（あまりを出すとき繰り下がり）.xls"
 
 		With えくせるあぷり
@@ -285,7 +284,7 @@ Partial Friend Class vbastart
 		End With
 		Exit Sub
 失敗:
-		えくせるあぷり.quit()
+		If Not えくせるあぷり Is Nothing Then えくせるあぷり.quit()
 		MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 
@@ -296,6 +295,7 @@ Partial Friend Class vbastart
 		Dim わーくぶく As Object
 		Dim えくせるあぷり As Object
 
+		On Error GoTo 失敗
 		'Excelのアプリケーションオブジェクトを生成
 		えくせるあぷり = CreateObject("Excel.Application")
 		わーくぶく = True
@@ -304,7 +304,6 @@ Partial Friend Class vbastart
 
 		'ブックを開く場合はここのファイル名を修正してください
 		Dim ファイル As String
-		On Error GoTo 失敗
 		ファイル = My.Application.Info.DirectoryPath & "\わり算80（あまりなし）.xls"
 
 		With えくせるあぷり
@@ -316,7 +315,7 @@ Partial Friend Class vbastart
 		End With
 		Exit Sub
 失敗:
-		えくせるあぷり.quit()
+		If Not えくせるあぷり Is Nothing Then えくせるあぷり.quit()
 		MsgBox("対象のExcelファイルが無いか、名前が変更された可能性があります。")
 	End Sub
 End Class

@@ -61,8 +61,12 @@ Public Class MenuTests
 		End Try
 	End Sub
 
-	<Fact>
-	Public Sub MissingWorkbookQuitsTheSpreadsheetApplicationAndSaysSo()
+	<Theory>
+	<InlineData(False, "Excel: Visible = True" & vbLf & "Excel: quit" & vbLf)>
+	<InlineData(True, "")>
+	Public Sub MissingWorkbookOrSpreadsheetApplicationGivesTheMessage(applicationMissing As Boolean, expectedOutput As String)
+		Dim spreadsheetApplication = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Excel.dll")
+		If applicationMissing Then File.Move(spreadsheetApplication, spreadsheetApplication & ".away")
 		Dim shownMessage As String = Nothing
 		Using closer As New Timer With {.Interval = 100}
 			AddHandler closer.Tick,
@@ -74,8 +78,11 @@ Public Class MenuTests
 					Next
 				End Sub
 			closer.Start()
-			Dim output = ClickOnMenu("bingo")
-			Assert.Equal("Excel: Visible = True" & vbLf & "Excel: quit" & vbLf, output)
+			Try
+				Assert.Equal(expectedOutput, ClickOnMenu("bingo"))
+			Finally
+				If applicationMissing Then File.Move(spreadsheetApplication & ".away", spreadsheetApplication)
+			End Try
 		End Using
 		Assert.Equal("対象のExcelファイルが無いか、名前が変更された可能性があります。", shownMessage)
 	End Sub
