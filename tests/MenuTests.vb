@@ -66,7 +66,6 @@ Public Class MenuTests
 	<InlineData(True, "")>
 	Public Sub MissingWorkbookOrSpreadsheetApplicationGivesTheMessage(applicationMissing As Boolean, expectedOutput As String)
 		Dim spreadsheetApplication = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Excel.dll")
-		If applicationMissing Then File.Move(spreadsheetApplication, spreadsheetApplication & ".away")
 		Dim shownMessage As String = Nothing
 		Using closer As New Timer With {.Interval = 100}
 			AddHandler closer.Tick,
@@ -78,6 +77,7 @@ Public Class MenuTests
 					Next
 				End Sub
 			closer.Start()
+			If applicationMissing Then File.Move(spreadsheetApplication, spreadsheetApplication & ".away")
 			Try
 				Assert.Equal(expectedOutput, ClickOnMenu("bingo"))
 			Finally
