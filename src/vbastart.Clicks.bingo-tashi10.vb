@@ -16,14 +16,14 @@ Partial Friend Class vbastart
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		Dim myPathArray As String
-		myPathArray = My.Application.Info.DirectoryPath & "\bingo.xls"
+		Dim myPath As String
+		myPath = My.Application.Info.DirectoryPath & "\bingo.xls"
 		
 		With Excelもどき
 			.Application.Visible = True
 			' On success the instance stays open for the user. The local reference is dropped and
 			' the launcher never quits it.
-			.Application.Workbooks.Open(FileName:=myPathArray)
+			.Application.Workbooks.Open(FileName:=myPath)
 		End With
 		' Without this, a successful open falls through into おしまい and quits the application the
 		' workbook just opened in.
@@ -44,12 +44,12 @@ Partial Friend Class vbastart
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		Dim myPathArray As String
-		myPathArray = My.Application.Info.DirectoryPath & "\サークル計算.xls"
+		Dim myPath As String
+		myPath = My.Application.Info.DirectoryPath & "\サークル計算.xls"
 		
 		With Excelもどき
 			.Application.Visible = True
-			.Application.Workbooks.Open(FileName:=myPathArray)
+			.Application.Workbooks.Open(FileName:=myPath)
 		End With
 		Exit Sub
 		
@@ -63,12 +63,12 @@ Partial Friend Class vbastart
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		Dim myPathArray As String
-		myPathArray = My.Application.Info.DirectoryPath & "\フラッシュカード簡単作成.xls"
+		Dim myPath As String
+		myPath = My.Application.Info.DirectoryPath & "\フラッシュカード簡単作成.xls"
 		
 		With Excelもどき
 			.Application.Visible = True
-			.Application.Workbooks.Open(FileName:=myPathArray)
+			.Application.Workbooks.Open(FileName:=myPath)
 		End With
 		Exit Sub
 		
@@ -82,12 +82,12 @@ Partial Friend Class vbastart
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		Dim myPathArray As String
-		myPathArray = My.Application.Info.DirectoryPath & "\10回ひき算.xls"
+		Dim myPath As String
+		myPath = My.Application.Info.DirectoryPath & "\10回ひき算.xls"
 		
 		With Excelもどき
 			.Application.Visible = True
-			.Application.Workbooks.Open(FileName:=myPathArray)
+			.Application.Workbooks.Open(FileName:=myPath)
 		End With
 		Exit Sub
 		
@@ -101,14 +101,14 @@ Partial Friend Class vbastart
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		Dim myPathArray As String
+		Dim myPath As String
 		' The name must match the file beside the executable character for character. For example,
 		' 百ます計算（ひき算）.xls uses full-width parentheses, while 時刻の計算(vba).xls uses half-width ones.
-		myPathArray = My.Application.Info.DirectoryPath & "\百ます計算（ひき算）.xls"
+		myPath = My.Application.Info.DirectoryPath & "\百ます計算（ひき算）.xls"
 		
 		With Excelもどき
 			.Application.Visible = True
-			.Application.Workbooks.Open(FileName:=myPathArray)
+			.Application.Workbooks.Open(FileName:=myPath)
 		End With
 		Exit Sub
 		
@@ -122,12 +122,12 @@ Partial Friend Class vbastart
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		Dim myPathArray As String
-		myPathArray = My.Application.Info.DirectoryPath & "\ひき算40.xls"
+		Dim myPath As String
+		myPath = My.Application.Info.DirectoryPath & "\ひき算40.xls"
 		
 		With Excelもどき
 			.Application.Visible = True
-			.Application.Workbooks.Open(FileName:=myPathArray)
+			.Application.Workbooks.Open(FileName:=myPath)
 		End With
 		Exit Sub
 		
@@ -141,12 +141,12 @@ Partial Friend Class vbastart
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		Dim myPathArray As String
-		myPathArray = My.Application.Info.DirectoryPath & "\ひき算80.xls"
+		Dim myPath As String
+		myPath = My.Application.Info.DirectoryPath & "\ひき算80.xls"
 		
 		With Excelもどき
 			.Application.Visible = True
-			.Application.Workbooks.Open(FileName:=myPathArray)
+			.Application.Workbooks.Open(FileName:=myPath)
 		End With
 		Exit Sub
 		
@@ -160,12 +160,12 @@ Partial Friend Class vbastart
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		Dim myPathArray As String
-		myPathArray = My.Application.Info.DirectoryPath & "\いくつずつふえる.xls"
+		Dim myPath As String
+		myPath = My.Application.Info.DirectoryPath & "\いくつずつふえる.xls"
 		
 		With Excelもどき
 			.Application.Visible = True
-			.Application.Workbooks.Open(FileName:=myPathArray)
+			.Application.Workbooks.Open(FileName:=myPath)
 		End With
 		Exit Sub
 		
@@ -179,12 +179,12 @@ Partial Friend Class vbastart
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		Dim myPathArray As String
-		myPathArray = My.Application.Info.DirectoryPath & "\ジグザグ計算.xls"
+		Dim myPath As String
+		myPath = My.Application.Info.DirectoryPath & "\ジグザグ計算.xls"
 		
 		With Excelもどき
 			.Application.Visible = True
-			.Application.Workbooks.Open(FileName:=myPathArray)
+			.Application.Workbooks.Open(FileName:=myPath)
 		End With
 		Exit Sub
 		
@@ -198,12 +198,12 @@ Partial Friend Class vbastart
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		Dim myPathArray As String
-		myPathArray = My.Application.Info.DirectoryPath & "\時刻の計算(vba).xls"
+		Dim myPath As String
+		myPath = My.Application.Info.DirectoryPath & "\時刻の計算(vba).xls"
 		
 		With Excelもどき
 			.Application.Visible = True
-			.Application.Workbooks.Open(FileName:=myPathArray)
+			.Application.Workbooks.Open(FileName:=myPath)
 		End With
 		Exit Sub
 		
@@ -217,12 +217,12 @@ Partial Friend Class vbastart
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		Dim myPathArray As String
-		myPathArray = My.Application.Info.DirectoryPath & "\百ます計算（かけ算）.xls"
+		Dim myPath As String
+		myPath = My.Application.Info.DirectoryPath & "\百ます計算（かけ算）.xls"
 		
 		With Excelもどき
 			.Application.Visible = True
-			.Application.Workbooks.Open(FileName:=myPathArray)
+			.Application.Workbooks.Open(FileName:=myPath)
 		End With
 		Exit Sub
 		
@@ -236,12 +236,12 @@ Partial Friend Class vbastart
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		Dim myPathArray As String
-		myPathArray = My.Application.Info.DirectoryPath & "\角度の学習１(vba).xls"
+		Dim myPath As String
+		myPath = My.Application.Info.DirectoryPath & "\角度の学習１(vba).xls"
 		
 		With Excelもどき
 			.Application.Visible = True
-			.Application.Workbooks.Open(FileName:=myPathArray)
+			.Application.Workbooks.Open(FileName:=myPath)
 		End With
 		Exit Sub
 		
@@ -255,12 +255,12 @@ Partial Friend Class vbastart
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		Dim myPathArray As String
-		myPathArray = My.Application.Info.DirectoryPath & "\角度の学習２(vba).xls"
+		Dim myPath As String
+		myPath = My.Application.Info.DirectoryPath & "\角度の学習２(vba).xls"
 		
 		With Excelもどき
 			.Application.Visible = True
-			.Application.Workbooks.Open(FileName:=myPathArray)
+			.Application.Workbooks.Open(FileName:=myPath)
 		End With
 		Exit Sub
 		
@@ -274,12 +274,12 @@ Partial Friend Class vbastart
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		Dim myPathArray As String
-		myPathArray = My.Application.Info.DirectoryPath & "\角度の学習３(vba).xls"
+		Dim myPath As String
+		myPath = My.Application.Info.DirectoryPath & "\角度の学習３(vba).xls"
 		
 		With Excelもどき
 			.Application.Visible = True
-			.Application.Workbooks.Open(FileName:=myPathArray)
+			.Application.Workbooks.Open(FileName:=myPath)
 		End With
 		Exit Sub
 		
@@ -293,12 +293,12 @@ Partial Friend Class vbastart
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		Dim myPathArray As String
-		myPathArray = My.Application.Info.DirectoryPath & "\漢字プリント1006.xls"
+		Dim myPath As String
+		myPath = My.Application.Info.DirectoryPath & "\漢字プリント1006.xls"
 		
 		With Excelもどき
 			.Application.Visible = True
-			.Application.Workbooks.Open(FileName:=myPathArray)
+			.Application.Workbooks.Open(FileName:=myPath)
 		End With
 		Exit Sub
 		
@@ -312,12 +312,12 @@ Partial Friend Class vbastart
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		Dim myPathArray As String
-		myPathArray = My.Application.Info.DirectoryPath & "\かけ算九九40.xls"
+		Dim myPath As String
+		myPath = My.Application.Info.DirectoryPath & "\かけ算九九40.xls"
 		
 		With Excelもどき
 			.Application.Visible = True
-			.Application.Workbooks.Open(FileName:=myPathArray)
+			.Application.Workbooks.Open(FileName:=myPath)
 		End With
 		Exit Sub
 		
@@ -331,12 +331,12 @@ Partial Friend Class vbastart
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		Dim myPathArray As String
-		myPathArray = My.Application.Info.DirectoryPath & "\かけ算九九80.xls"
+		Dim myPath As String
+		myPath = My.Application.Info.DirectoryPath & "\かけ算九九80.xls"
 		
 		With Excelもどき
 			.Application.Visible = True
-			.Application.Workbooks.Open(FileName:=myPathArray)
+			.Application.Workbooks.Open(FileName:=myPath)
 		End With
 		Exit Sub
 		
@@ -350,12 +350,12 @@ Partial Friend Class vbastart
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		Dim myPathArray As String
-		myPathArray = My.Application.Info.DirectoryPath & "\見積もり小数たし算.xls"
+		Dim myPath As String
+		myPath = My.Application.Info.DirectoryPath & "\見積もり小数たし算.xls"
 		
 		With Excelもどき
 			.Application.Visible = True
-			.Application.Workbooks.Open(FileName:=myPathArray)
+			.Application.Workbooks.Open(FileName:=myPath)
 		End With
 		Exit Sub
 		
@@ -369,12 +369,12 @@ Partial Friend Class vbastart
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		Dim myPathArray As String
-		myPathArray = My.Application.Info.DirectoryPath & "\見積もり小数ひき算.xls"
+		Dim myPath As String
+		myPath = My.Application.Info.DirectoryPath & "\見積もり小数ひき算.xls"
 		
 		With Excelもどき
 			.Application.Visible = True
-			.Application.Workbooks.Open(FileName:=myPathArray)
+			.Application.Workbooks.Open(FileName:=myPath)
 		End With
 		Exit Sub
 		
@@ -388,12 +388,12 @@ Partial Friend Class vbastart
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		Dim myPathArray As String
-		myPathArray = My.Application.Info.DirectoryPath & "\2段たし算.xls"
+		Dim myPath As String
+		myPath = My.Application.Info.DirectoryPath & "\2段たし算.xls"
 		
 		With Excelもどき
 			.Application.Visible = True
-			.Application.Workbooks.Open(FileName:=myPathArray)
+			.Application.Workbooks.Open(FileName:=myPath)
 		End With
 		Exit Sub
 		
@@ -407,12 +407,12 @@ Partial Friend Class vbastart
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		Dim myPathArray As String
-		myPathArray = My.Application.Info.DirectoryPath & "\お金の計算１(vba).xls"
+		Dim myPath As String
+		myPath = My.Application.Info.DirectoryPath & "\お金の計算１(vba).xls"
 		
 		With Excelもどき
 			.Application.Visible = True
-			.Application.Workbooks.Open(FileName:=myPathArray)
+			.Application.Workbooks.Open(FileName:=myPath)
 		End With
 		Exit Sub
 		
@@ -426,12 +426,12 @@ Partial Friend Class vbastart
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		Dim myPathArray As String
-		myPathArray = My.Application.Info.DirectoryPath & "\お金の計算２(vba).xls"
+		Dim myPath As String
+		myPath = My.Application.Info.DirectoryPath & "\お金の計算２(vba).xls"
 		
 		With Excelもどき
 			.Application.Visible = True
-			.Application.Workbooks.Open(FileName:=myPathArray)
+			.Application.Workbooks.Open(FileName:=myPath)
 		End With
 		Exit Sub
 		
@@ -445,12 +445,12 @@ Partial Friend Class vbastart
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		Dim myPathArray As String
-		myPathArray = My.Application.Info.DirectoryPath & "\お金の計算３(vba).xls"
+		Dim myPath As String
+		myPath = My.Application.Info.DirectoryPath & "\お金の計算３(vba).xls"
 		
 		With Excelもどき
 			.Application.Visible = True
-			.Application.Workbooks.Open(FileName:=myPathArray)
+			.Application.Workbooks.Open(FileName:=myPath)
 		End With
 		Exit Sub
 		
@@ -464,12 +464,12 @@ Partial Friend Class vbastart
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		Dim myPathArray As String
-		myPathArray = My.Application.Info.DirectoryPath & "\三角計算.xls"
+		Dim myPath As String
+		myPath = My.Application.Info.DirectoryPath & "\三角計算.xls"
 		
 		With Excelもどき
 			.Application.Visible = True
-			.Application.Workbooks.Open(FileName:=myPathArray)
+			.Application.Workbooks.Open(FileName:=myPath)
 		End With
 		Exit Sub
 		
@@ -483,12 +483,12 @@ Partial Friend Class vbastart
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		Dim myPathArray As String
-		myPathArray = My.Application.Info.DirectoryPath & "\整数たし算筆算.xls"
+		Dim myPath As String
+		myPath = My.Application.Info.DirectoryPath & "\整数たし算筆算.xls"
 		
 		With Excelもどき
 			.Application.Visible = True
-			.Application.Workbooks.Open(FileName:=myPathArray)
+			.Application.Workbooks.Open(FileName:=myPath)
 		End With
 		Exit Sub
 		
@@ -502,12 +502,12 @@ Partial Friend Class vbastart
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
 		エラートラップ = True
-		Dim myPathArray As String
-		myPathArray = My.Application.Info.DirectoryPath & "\10回たし算.xls"
+		Dim myPath As String
+		myPath = My.Application.Info.DirectoryPath & "\10回たし算.xls"
 		
 		With Excelもどき
 			.Application.Visible = True
-			.Application.Workbooks.Open(FileName:=myPathArray)
+			.Application.Workbooks.Open(FileName:=myPath)
 		End With
 		Exit Sub
 		
