@@ -8,14 +8,13 @@ Partial Friend Class vbastart
 	''' file name differs.
 	''' </summary>
 	Private Sub bingo_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles bingo.Click
-		' VB.NET gives all three names the type Object, so calls on Excelもどき are late bound and
-		' resolved at run time, which depends on Option Strict Off.
-		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		' Excelもどき has the type Object, so calls on it are late bound and resolved at run time,
+		' which depends on Option Strict Off.
+		Dim Excelもどき As Object
 		' From here on, any failure jumps to おしまい: creating the spreadsheet application, setting
 		' Visible and Open.
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
-		エラートラップ = True
 		Dim myPath As String
 		myPath = My.Application.Info.DirectoryPath & "\bingo.xls"
 		
@@ -40,10 +39,9 @@ Partial Friend Class vbastart
 	End Sub
 	
 	Private Sub ck_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ck.Click
-		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Dim Excelもどき As Object
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
-		エラートラップ = True
 		Dim myPath As String
 		myPath = My.Application.Info.DirectoryPath & "\サークル計算.xls"
 		
@@ -59,10 +57,9 @@ Partial Friend Class vbastart
 	End Sub
 	
 	Private Sub flash_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles flash.Click
-		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Dim Excelもどき As Object
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
-		エラートラップ = True
 		Dim myPath As String
 		myPath = My.Application.Info.DirectoryPath & "\フラッシュカード簡単作成.xls"
 		
@@ -78,10 +75,9 @@ Partial Friend Class vbastart
 	End Sub
 	
 	Private Sub hiki10_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles hiki10.Click
-		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Dim Excelもどき As Object
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
-		エラートラップ = True
 		Dim myPath As String
 		myPath = My.Application.Info.DirectoryPath & "\10回ひき算.xls"
 		
@@ -97,10 +93,9 @@ Partial Friend Class vbastart
 	End Sub
 	
 	Private Sub hiki100_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles hiki100.Click
-		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Dim Excelもどき As Object
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
-		エラートラップ = True
 		Dim myPath As String
 		' The name must match the file beside the executable character for character. For example,
 		' 百ます計算（ひき算）.xls uses full-width parentheses, while 時刻の計算(vba).xls uses half-width ones.
@@ -118,10 +113,9 @@ Partial Friend Class vbastart
 	End Sub
 	
 	Private Sub hiki40_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles hiki40.Click
-		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Dim Excelもどき As Object
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
-		エラートラップ = True
 		Dim myPath As String
 		myPath = My.Application.Info.DirectoryPath & "\ひき算40.xls"
 		
@@ -137,10 +131,9 @@ Partial Friend Class vbastart
 	End Sub
 	
 	Private Sub hiki80_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles hiki80.Click
-		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Dim Excelもどき As Object
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
-		エラートラップ = True
 		Dim myPath As String
 		myPath = My.Application.Info.DirectoryPath & "\ひき算80.xls"
 		
@@ -156,10 +149,9 @@ Partial Friend Class vbastart
 	End Sub
 	
 	Private Sub ikutsuzu1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ikutsuzu1.Click
-		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Dim Excelもどき As Object
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
-		エラートラップ = True
 		Dim myPath As String
 		myPath = My.Application.Info.DirectoryPath & "\いくつずつふえる.xls"
 		
@@ -175,10 +167,9 @@ Partial Friend Class vbastart
 	End Sub
 	
 	Private Sub jigu1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles jigu1.Click
-		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Dim Excelもどき As Object
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
-		エラートラップ = True
 		Dim myPath As String
 		myPath = My.Application.Info.DirectoryPath & "\ジグザグ計算.xls"
 		
@@ -194,10 +185,9 @@ Partial Friend Class vbastart
 	End Sub
 	
 	Private Sub jikoku1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles jikoku1.Click
-		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Dim Excelもどき As Object
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
-		エラートラップ = True
 		Dim myPath As String
 		myPath = My.Application.Info.DirectoryPath & "\時刻の計算(vba).xls"
 		
@@ -213,10 +203,9 @@ Partial Friend Class vbastart
 	End Sub
 	
 	Private Sub kake100_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kake100.Click
-		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Dim Excelもどき As Object
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
-		エラートラップ = True
 		Dim myPath As String
 		myPath = My.Application.Info.DirectoryPath & "\百ます計算（かけ算）.xls"
 		
@@ -232,10 +221,9 @@ Partial Friend Class vbastart
 	End Sub
 	
 	Private Sub kakudo1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kakudo1.Click
-		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Dim Excelもどき As Object
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
-		エラートラップ = True
 		Dim myPath As String
 		myPath = My.Application.Info.DirectoryPath & "\角度の学習１(vba).xls"
 		
@@ -251,10 +239,9 @@ Partial Friend Class vbastart
 	End Sub
 	
 	Private Sub kakudo2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kakudo2.Click
-		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Dim Excelもどき As Object
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
-		エラートラップ = True
 		Dim myPath As String
 		myPath = My.Application.Info.DirectoryPath & "\角度の学習２(vba).xls"
 		
@@ -270,10 +257,9 @@ Partial Friend Class vbastart
 	End Sub
 	
 	Private Sub kakudo3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kakudo3.Click
-		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Dim Excelもどき As Object
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
-		エラートラップ = True
 		Dim myPath As String
 		myPath = My.Application.Info.DirectoryPath & "\角度の学習３(vba).xls"
 		
@@ -289,10 +275,9 @@ Partial Friend Class vbastart
 	End Sub
 	
 	Private Sub kanji_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kanji.Click
-		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Dim Excelもどき As Object
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
-		エラートラップ = True
 		Dim myPath As String
 		myPath = My.Application.Info.DirectoryPath & "\漢字プリント1006.xls"
 		
@@ -308,10 +293,9 @@ Partial Friend Class vbastart
 	End Sub
 	
 	Private Sub kuku40_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kuku40.Click
-		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Dim Excelもどき As Object
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
-		エラートラップ = True
 		Dim myPath As String
 		myPath = My.Application.Info.DirectoryPath & "\かけ算九九40.xls"
 		
@@ -327,10 +311,9 @@ Partial Friend Class vbastart
 	End Sub
 	
 	Private Sub kuku80_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kuku80.Click
-		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Dim Excelもどき As Object
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
-		エラートラップ = True
 		Dim myPath As String
 		myPath = My.Application.Info.DirectoryPath & "\かけ算九九80.xls"
 		
@@ -346,10 +329,9 @@ Partial Friend Class vbastart
 	End Sub
 	
 	Private Sub mitsumori1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mitsumori1.Click
-		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Dim Excelもどき As Object
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
-		エラートラップ = True
 		Dim myPath As String
 		myPath = My.Application.Info.DirectoryPath & "\見積もり小数たし算.xls"
 		
@@ -365,10 +347,9 @@ Partial Friend Class vbastart
 	End Sub
 	
 	Private Sub mitsumori2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mitsumori2.Click
-		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Dim Excelもどき As Object
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
-		エラートラップ = True
 		Dim myPath As String
 		myPath = My.Application.Info.DirectoryPath & "\見積もり小数ひき算.xls"
 		
@@ -384,10 +365,9 @@ Partial Friend Class vbastart
 	End Sub
 	
 	Private Sub nidantashi_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles nidantashi.Click
-		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Dim Excelもどき As Object
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
-		エラートラップ = True
 		Dim myPath As String
 		myPath = My.Application.Info.DirectoryPath & "\2段たし算.xls"
 		
@@ -403,10 +383,9 @@ Partial Friend Class vbastart
 	End Sub
 	
 	Private Sub okane1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles okane1.Click
-		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Dim Excelもどき As Object
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
-		エラートラップ = True
 		Dim myPath As String
 		myPath = My.Application.Info.DirectoryPath & "\お金の計算１(vba).xls"
 		
@@ -422,10 +401,9 @@ Partial Friend Class vbastart
 	End Sub
 	
 	Private Sub okane2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles okane2.Click
-		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Dim Excelもどき As Object
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
-		エラートラップ = True
 		Dim myPath As String
 		myPath = My.Application.Info.DirectoryPath & "\お金の計算２(vba).xls"
 		
@@ -441,10 +419,9 @@ Partial Friend Class vbastart
 	End Sub
 	
 	Private Sub okane3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles okane3.Click
-		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Dim Excelもどき As Object
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
-		エラートラップ = True
 		Dim myPath As String
 		myPath = My.Application.Info.DirectoryPath & "\お金の計算３(vba).xls"
 		
@@ -460,10 +437,9 @@ Partial Friend Class vbastart
 	End Sub
 	
 	Private Sub sankaku_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles sankaku.Click
-		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Dim Excelもどき As Object
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
-		エラートラップ = True
 		Dim myPath As String
 		myPath = My.Application.Info.DirectoryPath & "\三角計算.xls"
 		
@@ -479,10 +455,9 @@ Partial Friend Class vbastart
 	End Sub
 	
 	Private Sub seitashihi_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles seitashihi.Click
-		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Dim Excelもどき As Object
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
-		エラートラップ = True
 		Dim myPath As String
 		myPath = My.Application.Info.DirectoryPath & "\整数たし算筆算.xls"
 		
@@ -498,10 +473,9 @@ Partial Friend Class vbastart
 	End Sub
 	
 	Private Sub tashi10_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tashi10.Click
-		Dim Excelもどき, エクセルスター, エラートラップ As Object
+		Dim Excelもどき As Object
 		On Error GoTo おしまい
 		Excelもどき = CreateObject("Excel.Application")
-		エラートラップ = True
 		Dim myPath As String
 		myPath = My.Application.Info.DirectoryPath & "\10回たし算.xls"
 		

@@ -8,13 +8,11 @@ Partial Friend Class vbastart
 	''' shipped file exactly.
 	''' </summary>
 	Private Sub tashi100_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tashi100.Click
-		Dim わーくぶく As Object
 		Dim えくせるあぷり As Object
 
 		On Error GoTo 失敗
 		'Excelのアプリケーションオブジェクトを生成
 		えくせるあぷり = CreateObject("Excel.Application")
-		わーくぶく = True
 		'取得に失敗した場合はExcelを起動したときのディレクトリにファイルが無いと
 		'ここで失敗します。
 
@@ -44,13 +42,11 @@ Partial Friend Class vbastart
 	''' Same steps as tashi100_Click; only the workbook file name differs.
 	''' </summary>
 	Private Sub tashi40_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tashi40.Click
-		Dim わーくぶく As Object
 		Dim えくせるあぷり As Object
 
 		On Error GoTo 失敗
 		'Excelのアプリケーションオブジェクトを生成
 		えくせるあぷり = CreateObject("Excel.Application")
-		わーくぶく = True
 		'取得に失敗した場合はExcelを起動したときのディレクトリにファイルが無いと
 		'ここで失敗します。
 
@@ -75,13 +71,11 @@ Partial Friend Class vbastart
 	''' Same steps as tashi100_Click; only the workbook file name differs.
 	''' </summary>
 	Private Sub tashi80_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tashi80.Click
-		Dim わーくぶく As Object
 		Dim えくせるあぷり As Object
 
 		On Error GoTo 失敗
 		'Excelのアプリケーションオブジェクトを生成
 		えくせるあぷり = CreateObject("Excel.Application")
-		わーくぶく = True
 		'取得に失敗した場合はExcelを起動したときのディレクトリにファイルが無いと
 		'ここで失敗します。
 
@@ -106,13 +100,11 @@ Partial Friend Class vbastart
 	''' Same steps as tashi100_Click; only the workbook file name differs.
 	''' </summary>
 	Private Sub tokei1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tokei1.Click
-		Dim わーくぶく As Object
 		Dim えくせるあぷり As Object
 
 		On Error GoTo 失敗
 		'Excelのアプリケーションオブジェクトを生成
 		えくせるあぷり = CreateObject("Excel.Application")
-		わーくぶく = True
 		'取得に失敗した場合はExcelを起動したときのディレクトリにファイルが無いと
 		'ここで失敗します。
 
@@ -137,13 +129,11 @@ Partial Friend Class vbastart
 	''' Same steps as tashi100_Click; only the workbook file name differs.
 	''' </summary>
 	Private Sub tokei2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tokei2.Click
-		Dim わーくぶく As Object
 		Dim えくせるあぷり As Object
 
 		On Error GoTo 失敗
 		'Excelのアプリケーションオブジェクトを生成
 		えくせるあぷり = CreateObject("Excel.Application")
-		わーくぶく = True
 		'取得に失敗した場合はExcelを起動したときのディレクトリにファイルが無いと
 		'ここで失敗します。
 
@@ -168,13 +158,11 @@ Partial Friend Class vbastart
 	''' Same steps as tashi100_Click; only the workbook file name differs.
 	''' </summary>
 	Private Sub tokei3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tokei3.Click
-		Dim わーくぶく As Object
 		Dim えくせるあぷり As Object
 
 		On Error GoTo 失敗
 		'Excelのアプリケーションオブジェクトを生成
 		えくせるあぷり = CreateObject("Excel.Application")
-		わーくぶく = True
 		'取得に失敗した場合はExcelを起動したときのディレクトリにファイルが無いと
 		'ここで失敗します。
 
@@ -199,13 +187,11 @@ Partial Friend Class vbastart
 	''' Same steps as tashi100_Click; only the workbook file name differs.
 	''' </summary>
 	Private Sub tokei4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tokei4.Click
-		Dim わーくぶく As Object
 		Dim えくせるあぷり As Object
 
 		On Error GoTo 失敗
 		'Excelのアプリケーションオブジェクトを生成
 		えくせるあぷり = CreateObject("Excel.Application")
-		わーくぶく = True
 		'取得に失敗した場合はExcelを起動したときのディレクトリにファイルが無いと
 		'ここで失敗します。
 
@@ -230,13 +216,11 @@ Partial Friend Class vbastart
 	''' Same steps as tashi100_Click; only the workbook file name differs.
 	''' </summary>
 	Private Sub waria100_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles waria100.Click
-		Dim わーくぶく As Object
 		Dim えくせるあぷり As Object
 
 		On Error GoTo 失敗
 		'Excelのアプリケーションオブジェクトを生成
 		えくせるあぷり = CreateObject("Excel.Application")
-		わーくぶく = True
 		'取得に失敗した場合はExcelを起動したときのディレクトリにファイルが無いと
 		'ここで失敗します。
 
@@ -261,13 +245,11 @@ Partial Friend Class vbastart
 	''' Same steps as tashi100_Click; only the workbook file name differs.
 	''' </summary>
 	Private Sub waria30_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles waria30.Click
-		Dim わーくぶく As Object
 		Dim えくせるあぷり As Object
 
 		On Error GoTo 失敗
 		'Excelのアプリケーションオブジェクトを生成
 		えくせるあぷり = CreateObject("Excel.Application")
-		わーくぶく = True
 		'取得に失敗した場合はExcelを起動したときのディレクトリにファイルが無いと
 		'ここで失敗します。
 
@@ -292,13 +274,11 @@ Partial Friend Class vbastart
 	''' Same steps as tashi100_Click; only the workbook file name differs.
 	''' </summary>
 	Private Sub warinashi_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles warinashi.Click
-		Dim わーくぶく As Object
 		Dim えくせるあぷり As Object
 
 		On Error GoTo 失敗
 		'Excelのアプリケーションオブジェクトを生成
 		えくせるあぷり = CreateObject("Excel.Application")
-		わーくぶく = True
 		'取得に失敗した場合はExcelを起動したときのディレクトリにファイルが無いと
 		'ここで失敗します。
 
