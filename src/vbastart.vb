@@ -41,8 +41,8 @@ Partial Class vbastart
     Public ToolTip1 As System.Windows.Forms.ToolTip
     ''' <summary>
     ''' WithEvents lets handlers bind with Handles clauses on the field name, so renaming a field
-    ''' also means renaming every Handles clause that uses it. These fields are Public and can be
-    ''' reached from outside the assembly.
+    ''' also means renaming every Handles clause that uses it. These fields are Public, but the class
+    ''' itself is Friend.
     ''' </summary>
     Public WithEvents jikoku1 As System.Windows.Forms.Button
     Public WithEvents Shape14 As System.Windows.Forms.Label
